@@ -1,0 +1,56 @@
+Partial Class FrmFormatAB
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents UcfabMatrix3Key122 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key123 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key124 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key125 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key126 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key127 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key128 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key129 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key130 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key131 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key132 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key133 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key134 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key135 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key136 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key137 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key138 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key139 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key140 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key141 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key142 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key143 As UCFABMatrix3Key
+    Friend WithEvents UcfabMatrix3Key144 As UCFABMatrix3Key
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Label196 As Label
+    Friend WithEvents Label200 As Label
+    Friend WithEvents Label202 As Label
+    Friend WithEvents Label208 As Label
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents Label233 As Label
+    Friend WithEvents Label235 As Label
+    Friend WithEvents tabFAB As TabControl
+    Friend WithEvents hexFormatID As UCHexTextBox
+    Friend WithEvents hexDebounceDownTime As UCHexTextBox
+    Friend WithEvents mnuNew As MenuItem
+    Friend WithEvents mnuFile As MenuItem
+    Friend WithEvents mnuOpen As MenuItem
+    Friend WithEvents mnuSave As MenuItem
+    Friend WithEvents mnuSaveAs As MenuItem
+    Friend WithEvents mnuHelp As MenuItem
+    Friend WithEvents mnuClose As MenuItem
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents mnuExit As MenuItem
+    Friend WithEvents mnuAbout As MenuItem
+    Friend WithEvents hexReserved20 As UCHexTextBox
+    Friend WithEvents hexReserved00 As UCHexTextBox
+    Friend WithEvents hexReserved01 As UCHexTextBox
+    Friend WithEvents hexReserved02 As UCHexTextBox
+    Friend WithEvents hexReserved03 As UCHexTextBox
+    Friend WithEvents hexReserved04 As UCHexTextBox
+    Friend WithEvents hexReserved21 As UCHexTextBox
+End Class
