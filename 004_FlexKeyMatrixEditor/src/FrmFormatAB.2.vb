@@ -37,6 +37,13 @@ Partial Public Class FrmFormatAB
         ' The size is set after the logo dialog closes.
         Me.Height = 700
         Me.Width = 1000
+        ' An edited macro key reloads its whole page, so the entries an extended macro runs over
+        ' are redrawn too.
+        For Each aPage As TabPage In New TabPage() {tpgMacroKeys0, tpgMacroKeys1, tpgMacroKeys2, tpgMacroKeys3, tpgMacroKeys4, tpgMacroKeys5}
+            For Each aCtrl As Control In aPage.Controls
+                If TypeOf aCtrl Is UCFABMacroKey Then AddHandler CType(aCtrl, UCFABMacroKey).DefinitionChanged, AddressOf tabFAB_SelectedIndexChanged
+            Next
+        Next
     End Sub
 
     Private Sub SetTitle()

@@ -81,6 +81,9 @@ Partial Public Class FrmFormatAB
 
     End Sub
 
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Only the component list is released, and only on an explicit Dispose call. During
