@@ -63,7 +63,7 @@ namespace FlexMatrixEditor
         public byte Length;
         public byte DescriptorType;
         [MarshalAs(UnmanagedType.ByValTStr, SizeConst = 31)]
-        public string String;
+        public string Text;
     }
 
     [StructLayout(LayoutKind.Sequential, Pack = 1, CharSet = CharSet.Unicode)]
@@ -72,7 +72,7 @@ namespace FlexMatrixEditor
         public byte Length;
         public byte DescriptorType;
         [MarshalAs(UnmanagedType.ByValTStr, SizeConst = 31)]
-        public string String;
+        public string Text;
     }
 
     /// <summary>

@@ -60,9 +60,9 @@ Public Class EditingTests
         Dim picker = Cell(Of UCFABMatrix1Key)(f.tpgMatrix1, "9F")
         ' Focus moves only on a real click here (Xvfb has no window manager), so the entry into
         ' the list and the leaving of it are raised as a click would raise them.
-        Focus(picker.cboKey, "OnEnter")
+        RaiseFocus(picker.cboKey, "OnEnter")
         picker.cboKey.SelectedIndex = 5
-        Focus(picker.cboKey, "OnLeave")
+        RaiseFocus(picker.cboKey, "OnLeave")
         Assert.Equal(5, FormatABG.Matrix1(&H9F))
         Assert.Equal("B", picker.cboKey.Text)
         f.mnuSave.PerformClick()

@@ -62,7 +62,7 @@ Friend Module UI
     ''' <summary>
     ''' Raises Enter or Leave on c, through OnEnter or OnLeave.
     ''' </summary>
-    Public Sub Focus(c As Control, onEvent As String)
+    Public Sub RaiseFocus(c As Control, onEvent As String)
         GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 

@@ -45,7 +45,7 @@ namespace FlexMatrixEditor
             Assert.Equal(0x1234, LFormat.ExtendedMatrixData[1]);
             Assert.Equal(0x5678, LFormat.HidDeviceDescriptor.ProductID);
             Assert.Equal(0x0409, LFormat.HidLangID.LangID);
-            Assert.Equal("Pad", LFormat.HidProductStr.String);
+            Assert.Equal("Pad", LFormat.HidProductStr.Text);
         }
 
         [Fact]
