@@ -154,7 +154,7 @@ Partial Class FrmEditMacroFunc
         '
         Me.cboMacroType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboMacroType.FormattingEnabled = True
-        Me.cboMacroType.Items.AddRange(New Object() {"Make All Break All", "Sequential at Press"})
+        Me.cboMacroType.Items.AddRange(New Object() {"Make All Break All", "Sequential at Press", "Sequential at Release"})
         Me.cboMacroType.Location = New System.Drawing.Point(8, 54)
         Me.cboMacroType.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.cboMacroType.Name = "cboMacroType"

@@ -55,6 +55,9 @@ Public Class FrmEditMacroFunc
                     Case 1
                         'Sequential at Press
                         ScanCodeEntry.Flag = 128 + &H10 + x
+                    Case 2
+                        'Sequential at Release
+                        ScanCodeEntry.Flag = 128 + &H20 + x
                 End Select
 
 

@@ -70,6 +70,11 @@ Public Class KeyDialogTests
         EditFunc(New CFormatAB.CScanCodeEntry With {.Flag = &H40, .USBCode1 = &H14, .USBCode0 = 11, .PS2Set3Code = 200},
                  Sub(d) shown = {CInt(d.rbFunctionKey.Checked), CInt(d.chkMake2.Checked), CInt(d.chkBreak0.Checked), d.cboFunc0.SelectedIndex, d.cboFunc2Param.SelectedIndex})
         Assert.Equal({-1, -1, -1, 11, 200}, shown)
+
+        ' A macro that FrmEditMacroExt stored as Sequential at Release keeps its type.
+        Dim e = EditFunc(New CFormatAB.CScanCodeEntry With {.Flag = &HA1, .USBCode1 = 4}, Sub(d) shown = {d.cboMacroType.SelectedIndex})
+        Assert.Equal({2}, shown)
+        Assert.Equal(&HA1, e.Flag)
     End Sub
 
     <Fact>
