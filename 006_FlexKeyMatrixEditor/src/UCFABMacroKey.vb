@@ -96,6 +96,49 @@ Public Class UCFABMacroKey
                     End If
                 End If
             End If
+            If CInt(Me.Tag) >= 3 Then
+                Dim ScanCodeEntryPrev As CFormatAB.CScanCodeEntry = Common.FormatABG.ScanCodeTable(CInt(Me.Tag) - 3)
+                If (ScanCodeEntryPrev.Flag And &HC0S) = &H80S Then
+                    ' A count of 13 covers three entries, and 14 four.
+                    If (ScanCodeEntryPrev.Flag And &HFS) >= 13 Then
+                        lblMacro.Text = "Cont   " + Common.FormatABG.SKKeyName(ScanCodeEntry.Flag)
+                        lblKey0.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.USBCode1)
+                        lblKey1.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.USBCode0)
+                        lblKey2.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.PS2Set1Code)
+                        lblKey3.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.PS2Set2Code)
+                        lblKey4.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.PS2Set3Code)
+                        KeyType = eKeyType.ExtMacroCont
+                        btnEdit.Visible = False
+                        btnExtMacro.Visible = False
+                        pnlFunction.Visible = False
+                        pnlMacro.Visible = True
+                        pnlNumlockShift.Visible = False
+                        pnlNormal.Visible = False
+                        Exit Sub
+                    End If
+                End If
+            End If
+            If CInt(Me.Tag) >= 4 Then
+                Dim ScanCodeEntryPrev As CFormatAB.CScanCodeEntry = Common.FormatABG.ScanCodeTable(CInt(Me.Tag) - 4)
+                If (ScanCodeEntryPrev.Flag And &HC0S) = &H80S Then
+                    If (ScanCodeEntryPrev.Flag And &HFS) >= 14 Then
+                        lblMacro.Text = "Cont   " + Common.FormatABG.SKKeyName(ScanCodeEntry.Flag)
+                        lblKey0.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.USBCode1)
+                        lblKey1.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.USBCode0)
+                        lblKey2.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.PS2Set1Code)
+                        lblKey3.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.PS2Set2Code)
+                        lblKey4.Text = Common.FormatABG.SKKeyName(ScanCodeEntry.PS2Set3Code)
+                        KeyType = eKeyType.ExtMacroCont
+                        btnEdit.Visible = False
+                        btnExtMacro.Visible = False
+                        pnlFunction.Visible = False
+                        pnlMacro.Visible = True
+                        pnlNumlockShift.Visible = False
+                        pnlNormal.Visible = False
+                        Exit Sub
+                    End If
+                End If
+            End If
             ' The top two flag bits select the layout: 01 function, 10 macro, 11 numlock shift, 00
             ' normal scan codes.
             If (ScanCodeEntry.Flag And &HC0S) = &H40S Then
@@ -129,6 +172,9 @@ Public Class UCFABMacroKey
                     Case &H10S
                         KeyType = eKeyType.MacroKey
                         lblMacro.Text = "SeqMacro"
+                    Case &H20S
+                        KeyType = eKeyType.MacroKey
+                        lblMacro.Text = "Macro(@Release)"
                     Case Else
                         lblMacro.Text = "Unknown"
                 End Select
@@ -196,10 +242,9 @@ Public Class UCFABMacroKey
 
         Dlg.ScanCodeEntry = Common.FormatABG.ScanCodeTable(Me.Tag)
 
-        ' For a sequence macro (&H9x) whose count is above 5, editing is sent to the
-        ' extended-macro dialog instead. The loaded entry is not used and this dialog is never
-        ' shown.
-        If (Dlg.ScanCodeEntry.Flag And &HF0S) = &H90S Then
+        ' For a macro of any type whose count is above 5, editing is sent to the extended-macro
+        ' dialog instead. The loaded entry is not used and this dialog is never shown.
+        If (Dlg.ScanCodeEntry.Flag And &HC0S) = &H80S Then
             If (Dlg.ScanCodeEntry.Flag And &HFS) > 5 Then
                 btnExtMacro_Click(Nothing, Nothing)
                 Exit Sub

@@ -159,6 +159,53 @@ Public Class EditingTests
     End Sub
 
     <Fact>
+    Public Sub AReleaseMacroRowReadsAsARelease()
+        Dim p = MakeBin(Sub(c)
+                            c.ScanCodeTable(232).Flag = &HA2
+                            c.ScanCodeTable(232).USBCode1 = &H7A
+                        End Sub)
+        Dim f = StartMain()
+        OpenFile(f, p)
+        f.tabFAB.SelectedIndex = 6
+        Assert.Equal("Macro(@Release)", Cell(Of UCFABMacroKey)(f.tpgMacroKeys0, "232").lblMacro.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AFourteenKeyMacroDrawsTheFourEntriesAfterItAsContinuations()
+        Dim p = MakeBin(Sub(c) c.ScanCodeTable(236).Flag = &H9E)
+        Dim f = StartMain()
+        OpenFile(f, p)
+        f.tabFAB.SelectedIndex = 6
+        For Each tag In {"237", "238", "239", "240"}
+            Assert.Equal(UCFABMacroKey.eKeyType.ExtMacroCont, Cell(Of UCFABMacroKey)(f.tpgMacroKeys0, tag).KeyType)
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EditOnAnExtendedMakeAllBreakAllMacroKeepsAllItsKeys()
+        Dim p = MakeBin(Sub(c)
+                            c.ScanCodeTable(247).Flag = &H87
+                            c.ScanCodeTable(247).USBCode1 = &H1D
+                            c.ScanCodeTable(248) = New CFormatAB.CScanCodeEntry With {.USBCode1 = &H1C}
+                        End Sub)
+        Dim f = StartMain()
+        OpenFile(f, p)
+        f.tabFAB.SelectedIndex = 6
+        Dim shown As Form = Nothing
+        Answer(Sub(d)
+                   shown = d
+                   Click("OK")(d)
+               End Sub)
+        Cell(Of UCFABMacroKey)(f.tpgMacroKeys0, "247").btnEdit.PerformClick()
+        Assert.IsType(Of FrmEditMacroExt)(shown)
+        Assert.Equal(&H87, FormatABG.ScanCodeTable(247).Flag)
+        Assert.Equal(&H1C, FormatABG.ScanCodeTable(248).USBCode1)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ChangingTheTabRegeneratesModifiedKeyNames()
         Dim f = StartMain()
         FormatABG.SKKeyName(4) = "Renamed"
