@@ -329,6 +329,7 @@ Public Class CFormatAB
         If Me.SFuncControl.PWMPeriod <> a.SFuncControl.PWMPeriod Or _
            Me.SFuncControl.PWMLevelNum <> a.SFuncControl.PWMLevelNum Or _
            Me.SFuncControl.PWMPowerOnLevel <> a.SFuncControl.PWMPowerOnLevel Or _
+           Me.SFuncControl.PWMAutoOffTimeLow <> a.SFuncControl.PWMAutoOffTimeLow Or _
            Me.SFuncControl.PWMAutoOffTime <> a.SFuncControl.PWMAutoOffTime Then
             Return 1
         End If
@@ -425,6 +426,7 @@ Public Class CFormatAB
         If Me.SFuncControl.PWM1_Period <> a.SFuncControl.PWM1_Period Or _
        Me.SFuncControl.PWM1_LevelNum <> a.SFuncControl.PWM1_LevelNum Or _
        Me.SFuncControl.PWM1_PowerOnLevel <> a.SFuncControl.PWM1_PowerOnLevel Or _
+       Me.SFuncControl.PWM1_AutoOffTimeLow <> a.SFuncControl.PWM1_AutoOffTimeLow Or _
        Me.SFuncControl.PWM1_AutoOffTime <> a.SFuncControl.PWM1_AutoOffTime Then
             Return 1
         End If

@@ -70,7 +70,7 @@ Partial Public Class FrmFormatAB
         If IsInInit = False And CheckModified() Then
             Select Case MsgBox("Save changes to the document?", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
-                    Save()
+                    If Not Save() Then Exit Sub
                 Case MsgBoxResult.Cancel
                     Exit Sub
                 Case MsgBoxResult.No
@@ -104,7 +104,7 @@ Partial Public Class FrmFormatAB
         If CheckModified() Then
             Select Case MsgBox("Save changes to the document?", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
-                    Save()
+                    If Not Save() Then Exit Sub
                 Case MsgBoxResult.Cancel
                     Exit Sub
                 Case MsgBoxResult.No

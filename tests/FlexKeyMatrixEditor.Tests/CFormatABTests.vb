@@ -40,6 +40,13 @@ Public Class CFormatABTests
         a = LoadBin(TemplatePath)
         a.ProductString = "X"
         Assert.Equal(1, a.CompareTo(b))
+        ' Each backlight's auto-off time low byte alone.
+        a = LoadBin(TemplatePath)
+        a.SFuncControl.PWMAutoOffTimeLow += 1
+        Assert.Equal(1, a.CompareTo(b))
+        a = LoadBin(TemplatePath)
+        a.SFuncControl.PWM1_AutoOffTimeLow += 1
+        Assert.Equal(1, a.CompareTo(b))
     End Sub
 
     <Fact>

@@ -21,6 +21,10 @@ Public Class FileMenuTests
         Answer(Click("Cancel"))
         f.mnuNew.PerformClick()
         Assert.Equal(5, FormatABG.Header.DebounceDownTime)
+        ' Cancel in the Save dialog keeps the document too.
+        Answer(Click("Yes"), Click("Cancel"))
+        f.mnuNew.PerformClick()
+        Assert.Equal(5, f.hexDebounceDownTime.Value)
 
         f.SaveFileDialog1.FileName = saved
         Answer(Click("Yes"), Click("Save"))
