@@ -406,8 +406,8 @@ namespace FlexMatrixEditor
             string RetName = PreDefinedValue2Name(keyValue);
             if (keyValue == 0) RetName = "";
 
-            // Every recursive call below passes keyValue & 127. Values 0 to 127 are all
-            // predefined, so the recursion always stops one level down.
+            // Every direct recursive call below passes keyValue & 127. Values 0 to 127 are all
+            // predefined, so that recursion always stops one level down.
             if ((keyValue == 0) || (RetName != "")) return RetName;
 
 
@@ -480,9 +480,21 @@ namespace FlexMatrixEditor
         public string Key2NameByKeyNo(int keyNo)
         {
             if (keyNo >= ExtendedMatrixData.Length) return "ERR";
+            // A slot already being named further up the call chain refers back to itself.
+            if (KeyNosBeingNamed.Contains(keyNo)) return "ERR";
             var Value = ExtendedMatrixData[keyNo];
-            return Key2NameByValue(Value, keyNo);
+            KeyNosBeingNamed.Add(keyNo);
+            try
+            {
+                return Key2NameByValue(Value, keyNo);
+            }
+            finally
+            {
+                KeyNosBeingNamed.Remove(keyNo);
+            }
         }
+
+        private HashSet<int> KeyNosBeingNamed = new HashSet<int>();
 
         /// <summary>
         /// Names an extended key value with the prefix "EK", then the slot number, or "xx" when no

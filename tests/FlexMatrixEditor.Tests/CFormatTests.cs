@@ -91,6 +91,9 @@ namespace FlexMatrixEditor
             Assert.Equal("", LFormat.SKeyValue2Name(0));
             Assert.Equal("EKxx_Mac_LCtrlRAltRWin_B", LFormat.Key2NameByValue(0x8000 + 0x100 + 0x4000 + 0x80 + 5));
             Assert.Equal("ERR", LFormat.Key2NameByKeyNo(128));
+            // A slot whose value names that same slot is named "ERR" the second time round.
+            var LSelfNamed = Load(MakeFile(new ushort[] { 0x2082 }, new ushort[] { 0, 4, 0x2082 }));
+            Assert.Equal("Mac_EK2_Mac_ERR", LSelfNamed.MatrixTabSKeyList.Last().Name);
         }
 
         [Fact]
