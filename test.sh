@@ -1,10 +1,10 @@
 #!/bin/sh
-# Builds the editor, the 002 library with its example, and both test projects, then runs every
+# Builds the editor, the FlexMatrixEditor library with its example, and both test projects, then runs every
 # test: under Xvfb, since the editor's tests open its windows, and with MONO_IOMAP=all, so that
 # Mono opens the editor's "\name" paths.
 set -e
 cd "$(dirname "$0")"
-for p in tests/FlexKeyMatrixEditor.Tests tests/FlexMatrixEditor.Tests 002_FlexMatrixEditor/example; do
+for p in tests/FlexKeyMatrixEditor.Tests tests/FlexMatrixEditor.Tests FlexMatrixEditor.Example; do
     dotnet build "$p"
 done
 bin=bin/Debug/net48
