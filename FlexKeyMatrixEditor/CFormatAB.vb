@@ -467,10 +467,9 @@ Public Class CFormatAB
     Public Sub Load(ByVal dataStream As Stream)
         Dim reader As BinaryReader
 
-        Dim counter_p0_r06 As Integer
+        Dim i As Integer
 
         Dim StringPointer, StringLenOrType As Integer
-        Dim StringTemp(1) As Byte
         Dim encode As System.Text.Encoding
 
 
@@ -539,13 +538,13 @@ Public Class CFormatAB
 
         Me.Matrix3 = reader.ReadBytes(CFormatAB.conMatrixSize)
 
-        For counter_p0_r06 = 0 To CFormatAB.conScanCodeTableSize - 1
-            Me.ScanCodeTable(counter_p0_r06).Flag = reader.ReadByte()
-            Me.ScanCodeTable(counter_p0_r06).USBCode1 = reader.ReadByte()
-            Me.ScanCodeTable(counter_p0_r06).USBCode0 = reader.ReadByte()
-            Me.ScanCodeTable(counter_p0_r06).PS2Set1Code = reader.ReadByte()
-            Me.ScanCodeTable(counter_p0_r06).PS2Set2Code = reader.ReadByte()
-            Me.ScanCodeTable(counter_p0_r06).PS2Set3Code = reader.ReadByte()
+        For i = 0 To CFormatAB.conScanCodeTableSize - 1
+            Me.ScanCodeTable(i).Flag = reader.ReadByte()
+            Me.ScanCodeTable(i).USBCode1 = reader.ReadByte()
+            Me.ScanCodeTable(i).USBCode0 = reader.ReadByte()
+            Me.ScanCodeTable(i).PS2Set1Code = reader.ReadByte()
+            Me.ScanCodeTable(i).PS2Set2Code = reader.ReadByte()
+            Me.ScanCodeTable(i).PS2Set3Code = reader.ReadByte()
         Next
 
         Me.PS2Set3KeyTypeTypematic = reader.ReadBytes(CFormatAB.conPS2Set3KeyTypeTableSize)
@@ -608,22 +607,20 @@ Public Class CFormatAB
     ''' </summary>
     Public Sub Save(ByVal dataStream As Stream)
 
-        Dim reader As BinaryWriter
-        Dim startPosition As Integer
-        Dim counter_p0_r06 As Integer
+        Dim writer As BinaryWriter
+        Dim i As Integer
 
-        reader = New BinaryWriter(dataStream)
-        startPosition = CInt(dataStream.Position)
+        writer = New BinaryWriter(dataStream)
 
-        reader.Write(Me.Header.FormatID)
-        reader.Write(Me.Header.Reserved0)
-        reader.Write(Me.Header.MfrData)
-        reader.Write(Me.Header.Reserved1)
-        reader.Write(Me.Header.DebounceDownTime)
-        reader.Write(Me.Header.DebounceUpTime)
-        reader.Write(Me.Header.Reserved2)
+        writer.Write(Me.Header.FormatID)
+        writer.Write(Me.Header.Reserved0)
+        writer.Write(Me.Header.MfrData)
+        writer.Write(Me.Header.Reserved1)
+        writer.Write(Me.Header.DebounceDownTime)
+        writer.Write(Me.Header.DebounceUpTime)
+        writer.Write(Me.Header.Reserved2)
 
-        reader.Write(Me.SFuncControl.LFnMode)
+        writer.Write(Me.SFuncControl.LFnMode)
 
         ' Reverse of the mapping in Load: in-memory 2 and 3 become 128 and 129 in the file.
         ' LFnMode is written without any mapping.
@@ -634,61 +631,61 @@ Public Class CFormatAB
             modetemp = 129
         End If
 
-        reader.Write(modetemp)
+        writer.Write(modetemp)
 
-        reader.Write(Me.SFuncControl.GPOPowerOnState)
-        reader.Write(Me.SFuncControl.GPOConfig0)
-        reader.Write(Me.SFuncControl.GPOConfig1)
-        reader.Write(Me.SFuncControl.SCOStateNum)
-        reader.Write(Me.SFuncControl.SCOPowerOnState)
-        reader.Write(Me.SFuncControl.SCOStateTable)
-        reader.Write(Me.SFuncControl.SCOGPOMask)
-        reader.Write(Me.SFuncControl.PWMPeriod)
-        reader.Write(Me.SFuncControl.PWMLevelNum)
-        reader.Write(Me.SFuncControl.PWMPowerOnLevel)
-        reader.Write(Me.SFuncControl.PWMLevelTable)
-        reader.Write(Me.SFuncControl.PWMAutoOffTime)
-        reader.Write(Me.SFuncControl.PWMAutoOffTimeLow)
-        reader.Write(Me.SFuncControl.LEDInverted)
-        reader.Write(Me.SFuncControl.Reserved0)
-        reader.Write(Me.SFuncControl.SuspendControl)
-        reader.Write(Me.SFuncControl.EmergencyLEDAutoOffTime)
-        reader.Write(Me.SFuncControl.Reserved1)
+        writer.Write(Me.SFuncControl.GPOPowerOnState)
+        writer.Write(Me.SFuncControl.GPOConfig0)
+        writer.Write(Me.SFuncControl.GPOConfig1)
+        writer.Write(Me.SFuncControl.SCOStateNum)
+        writer.Write(Me.SFuncControl.SCOPowerOnState)
+        writer.Write(Me.SFuncControl.SCOStateTable)
+        writer.Write(Me.SFuncControl.SCOGPOMask)
+        writer.Write(Me.SFuncControl.PWMPeriod)
+        writer.Write(Me.SFuncControl.PWMLevelNum)
+        writer.Write(Me.SFuncControl.PWMPowerOnLevel)
+        writer.Write(Me.SFuncControl.PWMLevelTable)
+        writer.Write(Me.SFuncControl.PWMAutoOffTime)
+        writer.Write(Me.SFuncControl.PWMAutoOffTimeLow)
+        writer.Write(Me.SFuncControl.LEDInverted)
+        writer.Write(Me.SFuncControl.Reserved0)
+        writer.Write(Me.SFuncControl.SuspendControl)
+        writer.Write(Me.SFuncControl.EmergencyLEDAutoOffTime)
+        writer.Write(Me.SFuncControl.Reserved1)
 
-        reader.Write(Me.Matrix0)
-        reader.Write(Me.Matrix1)
-        reader.Write(Me.Matrix2)
-        reader.Write(Me.Matrix3)
+        writer.Write(Me.Matrix0)
+        writer.Write(Me.Matrix1)
+        writer.Write(Me.Matrix2)
+        writer.Write(Me.Matrix3)
 
-        For counter_p0_r06 = 0 To CFormatAB.conScanCodeTableSize - 1
-            reader.Write(Me.ScanCodeTable(counter_p0_r06).Flag)
-            reader.Write(Me.ScanCodeTable(counter_p0_r06).USBCode1)
-            reader.Write(Me.ScanCodeTable(counter_p0_r06).USBCode0)
-            reader.Write(Me.ScanCodeTable(counter_p0_r06).PS2Set1Code)
-            reader.Write(Me.ScanCodeTable(counter_p0_r06).PS2Set2Code)
-            reader.Write(Me.ScanCodeTable(counter_p0_r06).PS2Set3Code)
+        For i = 0 To CFormatAB.conScanCodeTableSize - 1
+            writer.Write(Me.ScanCodeTable(i).Flag)
+            writer.Write(Me.ScanCodeTable(i).USBCode1)
+            writer.Write(Me.ScanCodeTable(i).USBCode0)
+            writer.Write(Me.ScanCodeTable(i).PS2Set1Code)
+            writer.Write(Me.ScanCodeTable(i).PS2Set2Code)
+            writer.Write(Me.ScanCodeTable(i).PS2Set3Code)
         Next
 
-        reader.Write(Me.PS2Set3KeyTypeTypematic)
-        reader.Write(Me.PS2Set3KeyTypeMakeOnly)
-        reader.Write(Me.ExtPS2CodeToSKey)
-        reader.Write(Me.ExtPS2E0CodeToSKey)
+        writer.Write(Me.PS2Set3KeyTypeTypematic)
+        writer.Write(Me.PS2Set3KeyTypeMakeOnly)
+        writer.Write(Me.ExtPS2CodeToSKey)
+        writer.Write(Me.ExtPS2E0CodeToSKey)
 
-        reader.Write(Me.SFuncControl.PWM1_Period)
-        reader.Write(Me.SFuncControl.PWM1_LevelNum)
-        reader.Write(Me.SFuncControl.PWM1_PowerOnLevel)
-        reader.Write(Me.SFuncControl.PWM1_LevelTable)
-        reader.Write(Me.SFuncControl.PWM1_AutoOffTime)
-        reader.Write(Me.SFuncControl.PWM1_AutoOffTimeLow)
-        reader.Write(Me.Unused)
+        writer.Write(Me.SFuncControl.PWM1_Period)
+        writer.Write(Me.SFuncControl.PWM1_LevelNum)
+        writer.Write(Me.SFuncControl.PWM1_PowerOnLevel)
+        writer.Write(Me.SFuncControl.PWM1_LevelTable)
+        writer.Write(Me.SFuncControl.PWM1_AutoOffTime)
+        writer.Write(Me.SFuncControl.PWM1_AutoOffTimeLow)
+        writer.Write(Me.Unused)
 
 
         ' Must run before Extended is written, so the pointer table and descriptors match the
         ' current strings.
         SyncStringDescriptor()
-        reader.Write(Me.Extended)
+        writer.Write(Me.Extended)
         ' Closing the BinaryWriter also closes dataStream.
-        reader.Close()
+        writer.Close()
 
     End Sub
     ''' <summary>
@@ -718,7 +715,7 @@ Public Class CFormatAB
         ' throws OverflowException above 255, so each string may hold at most 126 characters (126
         ' * 2 + 2 = 254).
         Me.Extended(StringPointer) = CByte(StringTotalLen)
-        Me.Extended(StringPointer + 1) = 3
+        Me.Extended(StringPointer + 1) = conStringDescriptorType
         StringData = encode.GetBytes(CType(Me.ManufacturerString, Char()), 0, Me.ManufacturerString.Length)
         ' The three descriptors together must end within the 512 bytes of Extended, otherwise
         ' CopyTo throws ArgumentException.
@@ -734,7 +731,7 @@ Public Class CFormatAB
         Me.Extended(CFormatAB.conProductStringSizeHOffset - CFormatAB.conExtendedOffset) = CByte(StringTotalLen \ 256)
         Me.Extended(CFormatAB.conProductStringSizeLOffset - CFormatAB.conExtendedOffset) = CByte(StringTotalLen Mod 256)
         Me.Extended(StringPointer) = CByte(StringTotalLen)
-        Me.Extended(StringPointer + 1) = 3
+        Me.Extended(StringPointer + 1) = conStringDescriptorType
         StringData = encode.GetBytes(CType(Me.ProductString, Char()), 0, Me.ProductString.Length)
         StringData.CopyTo(Me.Extended, StringPointer + 2)
 
@@ -746,7 +743,7 @@ Public Class CFormatAB
         Me.Extended(CFormatAB.conSerialNumberStringSizeHOffset - CFormatAB.conExtendedOffset) = CByte(StringTotalLen \ 256)
         Me.Extended(CFormatAB.conSerialNumberStringSizeLOffset - CFormatAB.conExtendedOffset) = CByte(StringTotalLen Mod 256)
         Me.Extended(StringPointer) = CByte(StringTotalLen)
-        Me.Extended(StringPointer + 1) = 3
+        Me.Extended(StringPointer + 1) = conStringDescriptorType
         StringData = encode.GetBytes(CType(Me.SerialNumberString, Char()), 0, Me.SerialNumberString.Length)
         StringData.CopyTo(Me.Extended, StringPointer + 2)
 
