@@ -14,7 +14,7 @@ Public Class FrmEditMacroExt
     ''' </summary>
     Private OriginalMacroKeyNumber As Byte
 
-    Private Sub FrmEditMacroFunc_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FrmEditMacroExt_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         ' Nothing can be written without the header entry. Load also cancels the dialog in that
         ' case.
@@ -266,7 +266,7 @@ Public Class FrmEditMacroExt
     ''' Fills the key lists, then decodes the existing entries into the combos and disables the
     ''' blocks whose entry is missing.
     ''' </summary>
-    Private Sub FrmEditMacroFunc_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmEditMacroExt_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim I As Integer
 
         ' Holds off redrawing while thousands of items are added across 29 lists.
