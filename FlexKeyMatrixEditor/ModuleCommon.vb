@@ -14,8 +14,6 @@ Module Common
         ' Must run before any control is created, or forms built earlier use the old rendering
         ' style.
         Application.EnableVisualStyles()
-        Dim aForm As New FrmFormatAB()
-
         Application.Run(New FrmFormatAB)
     End Sub
 
