@@ -203,9 +203,9 @@ namespace FlexMatrixEditor
 
             bool Result;
 
-            var LMs = File.OpenRead(dataFileName);
-            Result = Load(LMs);
-            LMs.Close();
+            var LFs = File.OpenRead(dataFileName);
+            Result = Load(LFs);
+            LFs.Close();
 
             return Result;
         }
@@ -389,8 +389,8 @@ namespace FlexMatrixEditor
         {
 
             BinaryWriter BW = new BinaryWriter(dataStream);
-            byte[] Lbyte_s = GetBytes();
-            BW.Write(Lbyte_s);
+            byte[] LBytes = GetBytes();
+            BW.Write(LBytes);
             BW.Close();
         }
 
