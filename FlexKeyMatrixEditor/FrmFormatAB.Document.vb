@@ -47,9 +47,6 @@ Partial Public Class FrmFormatAB
     End Sub
 
     Private Sub SetTitle()
-        Dim i As Integer
-        i = Application.ProductVersion.IndexOf(".")
-        i = Application.ProductVersion.IndexOf(".", i + 1)
         ' An empty FileName marks an unsaved new document and is shown as [New].
         If FileName = "" Then
             Me.Text = Application.ProductName & " V" & String.Format("{0}", Application.ProductVersion) & "  [New]"
@@ -372,12 +369,10 @@ Partial Public Class FrmFormatAB
         End If
 
         If page = "Matrix0" And Not Matrix0Page_IsLoaded Then
-            ' The instance is created only to get its type for the exact-type test below. Controls
-            ' of a derived type do not match.
-            Dim C As New UCFABMatrix0Key
+            ' The exact-type test below leaves out controls of a derived type.
             Dim O As Control
             For Each O In tpgMatrix0.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMatrix0Key) Then
                     CType(O, UCFABMatrix0Key).LoadData()
                 End If
             Next
@@ -385,10 +380,9 @@ Partial Public Class FrmFormatAB
         End If
 
         If page = "Matrix1" And Not Matrix1Page_IsLoaded Then
-            Dim C As New UCFABMatrix1Key
             Dim O As Control
             For Each O In tpgMatrix1.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMatrix1Key) Then
                     CType(O, UCFABMatrix1Key).LoadData()
                 End If
             Next
@@ -396,10 +390,9 @@ Partial Public Class FrmFormatAB
         End If
 
         If page = "Matrix2" And Not Matrix2Page_IsLoaded Then
-            Dim C As New UCFABMatrix2Key
             Dim O As Control
             For Each O In tpgMatrix2.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMatrix2Key) Then
                     CType(O, UCFABMatrix2Key).LoadData()
                 End If
             Next
@@ -408,10 +401,9 @@ Partial Public Class FrmFormatAB
 
 
         If page = "Matrix3" And Not Matrix3Page_IsLoaded Then
-            Dim C As New UCFABMatrix3Key
             Dim O As Control
             For Each O In tpgMatrix3.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMatrix3Key) Then
                     CType(O, UCFABMatrix3Key).LoadData()
                 End If
             Next
@@ -421,60 +413,54 @@ Partial Public Class FrmFormatAB
         ' The macro pages keep no loaded flag, so every call reloads their controls from
         ' FormatABG.
         If page = "MacroKeys0" Then
-            Dim C As New UCFABMacroKey
             Dim O As Control
             For Each O In tpgMacroKeys0.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMacroKey) Then
                     CType(O, UCFABMacroKey).LoadData()
                 End If
             Next
         End If
 
         If page = "MacroKeys1" Then
-            Dim C As New UCFABMacroKey
             Dim O As Control
             For Each O In tpgMacroKeys1.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMacroKey) Then
                     CType(O, UCFABMacroKey).LoadData()
                 End If
             Next
         End If
 
         If page = "MacroKeys2" Then
-            Dim C As New UCFABMacroKey
             Dim O As Control
             For Each O In tpgMacroKeys2.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMacroKey) Then
                     CType(O, UCFABMacroKey).LoadData()
                 End If
             Next
         End If
 
         If page = "MacroKeys3" Then
-            Dim C As New UCFABMacroKey
             Dim O As Control
             For Each O In tpgMacroKeys3.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMacroKey) Then
                     CType(O, UCFABMacroKey).LoadData()
                 End If
             Next
         End If
 
         If page = "MacroKeys4" Then
-            Dim C As New UCFABMacroKey
             Dim O As Control
             For Each O In tpgMacroKeys4.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMacroKey) Then
                     CType(O, UCFABMacroKey).LoadData()
                 End If
             Next
         End If
 
         If page = "MacroKeys5" Then
-            Dim C As New UCFABMacroKey
             Dim O As Control
             For Each O In tpgMacroKeys5.Controls
-                If O.GetType Is C.GetType Then
+                If O.GetType Is GetType(UCFABMacroKey) Then
                     CType(O, UCFABMacroKey).LoadData()
                 End If
             Next
