@@ -68,7 +68,7 @@ Public Class FrmEditMacroFunc
                 ScanCodeEntry.USBCode1 = &H0
 
                 If chkPS2Set3E0.Checked Then
-                    ScanCodeEntry.Flag = ScanCodeEntry.Flag Or &H40
+                    ScanCodeEntry.Flag = ScanCodeEntry.Flag Or &HC0
                 End If
 
                 If chkPS2Set12E0.Checked Then
