@@ -836,7 +836,7 @@ Partial Class FrmFormatAB
         '
         'btnClearMatrix2
         '
-        Me.btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix2.Location = New System.Drawing.Point(72, 537)
         Me.btnClearMatrix2.Name = "btnClearMatrix2"
         Me.btnClearMatrix2.Size = New System.Drawing.Size(109, 23)
