@@ -92,7 +92,7 @@ Public Class FrmEditMacroFunc
                 ScanCodeEntry.Flag = 0
                 ScanCodeEntry.USBCode1 = 0
                 If chkPS2Set3E0.Checked Then
-                    ScanCodeEntry.Flag = ScanCodeEntry.Flag Or 64
+                    ScanCodeEntry.Flag = ScanCodeEntry.Flag Or 192
                 End If
                 If chkPS2Set12E0.Checked Then
                     ScanCodeEntry.Flag = ScanCodeEntry.Flag Or 8
