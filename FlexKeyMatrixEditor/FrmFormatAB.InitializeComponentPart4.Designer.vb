@@ -1285,7 +1285,7 @@ Partial Class FrmFormatAB
         '
         'btnClearMatrix1
         '
-        Me.btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix1.Location = New System.Drawing.Point(72, 537)
         Me.btnClearMatrix1.Name = "btnClearMatrix1"
         Me.btnClearMatrix1.Size = New System.Drawing.Size(109, 23)
