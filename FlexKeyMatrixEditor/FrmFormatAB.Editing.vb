@@ -360,10 +360,13 @@ Partial Public Class FrmFormatAB
 
         Dim fn As String = ImportFileDialog1.FileName
         Dim IStream As FileStream = File.Open(fn, FileMode.Open, FileAccess.Read)
-        ' The file is parsed into a separate CFormatAB, so FormatABG is not touched by the load
-        ' itself.
-        f.Load(IStream)
-        IStream.Close()
+        Try
+            ' The file is parsed into a separate CFormatAB, so FormatABG is not touched by the load
+            ' itself.
+            f.Load(IStream)
+        Finally
+            IStream.Close()
+        End Try
         ' CopyTo writes into the existing arrays from index 0. Each FormatABG matrix must be at
         ' least as long as the imported one, or CopyTo throws.
         f.Matrix0.CopyTo(FormatABG.Matrix0, 0)
