@@ -196,6 +196,7 @@ Public Class UCFABMacroKey
                 pnlNormal.Visible = False
             Else
 
+                KeyType = eKeyType.NormalKey
                 lblNormalControl.Text = Hex(ScanCodeEntry.Flag)
                 ' The top two bits of USBCode1 pick the page label, and the remaining six bits
                 ' with USBCode0 give the code. For example, USBCode1 &H47 and USBCode0 &H2A show
@@ -207,8 +208,10 @@ Public Class UCFABMacroKey
                         lblUSBCode.Text = "Pg1"
                     Case &H80S
                         lblUSBCode.Text = "PgC"
+                    Case Else
+                        lblUSBCode.Text = "Unknown"
                 End Select
-                lblUSBCode.Text = lblUSBCode.Text + " - " + Hex(ScanCodeEntry.USBCode1 And &H3FS) + Hex(ScanCodeEntry.USBCode0)
+                lblUSBCode.Text = lblUSBCode.Text + " - " + Hex(ScanCodeEntry.USBCode1 And &H3FS) + Hex(ScanCodeEntry.USBCode0).PadLeft(2, "0"c)
                 ' In this branch, flag bit 6 is set only when bits 7:6 are both 1; it adds the E0
                 ' prefix to Set 3 only.
                 If ScanCodeEntry.Flag And &H40S Then
@@ -241,6 +244,7 @@ Public Class UCFABMacroKey
         ' this dialog.
         If (FrmEditMacroFunc.ScanCodeEntry.Flag And &HC0S) = &H80S Then
             If (FrmEditMacroFunc.ScanCodeEntry.Flag And &HFS) > 5 Then
+                FrmEditMacroFunc.Dispose()
                 btnExtMacro_Click(Nothing, Nothing)
                 Exit Sub
             End If
@@ -252,6 +256,7 @@ Public Class UCFABMacroKey
                 LoadData()
             End If
         End If
+        FrmEditMacroFunc.Dispose()
     End Sub
 
     ''' <summary>
@@ -277,5 +282,6 @@ Public Class UCFABMacroKey
         If FrmEditMacroExt.ShowDialog = DialogResult.OK Then
             LoadData()
         End If
+        FrmEditMacroExt.Dispose()
     End Sub
 End Class

@@ -127,5 +127,14 @@ Public Class KeyDialogTests
         row.Tag = "14"
         row.LoadData()
         Assert.Equal({"29", "Pg1 - 71A", "E0 12", "E0 34"}, {row.lblNormalControl.Text, row.lblUSBCode.Text, row.lblPS2Set1Code.Text, row.lblPS2Set3Code.Text})
+        Assert.Equal(UCFABMacroKey.eKeyType.NormalKey, row.KeyType)
+
+        ' Page bits 11 name no page, and a low byte below &H10 keeps its leading zero, on every reload.
+        t(15).USBCode1 = &HC1
+        t(15).USBCode0 = 5
+        row.Tag = "15"
+        row.LoadData()
+        row.LoadData()
+        Assert.Equal("Unknown - 105", row.lblUSBCode.Text)
     End Sub
 End Class
