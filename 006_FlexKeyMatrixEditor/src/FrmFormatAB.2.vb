@@ -64,7 +64,7 @@ Partial Public Class FrmFormatAB
         If (Not IsInInit) And CheckModified() Then
             Select Case MsgBox("Save changes to the document?", vbYesNoCancel + vbCritical + vbQuestion)
                 Case vbYes
-                    Save()
+                    If Not Save() Then Exit Sub
                 Case vbCancel
                     Exit Sub
             End Select
@@ -94,7 +94,7 @@ Partial Public Class FrmFormatAB
         If CheckModified() Then
             Select Case MsgBox("Save changes to the document?", vbYesNoCancel + vbCritical + vbQuestion)
                 Case vbYes
-                    Save()
+                    If Not Save() Then Exit Sub
                 Case vbCancel
                     Exit Sub
             End Select
@@ -110,8 +110,11 @@ Partial Public Class FrmFormatAB
         ' file instead of the template.
         FileName = OpenFileDialog1.FileName
         Dim fs As IO.FileStream = IO.File.Open(FileName, IO.FileMode.Open, IO.FileAccess.Read)
-        FormatABG.Load(fs)
-        fs.Close()
+        Try
+            FormatABG.Load(fs)
+        Finally
+            fs.Close()
+        End Try
         SetLoadFlags()
         tabFAB.SelectedIndex = 0
         LoadData("Basic")
@@ -179,8 +182,11 @@ Partial Public Class FrmFormatAB
         Else
             fs = IO.File.Open(FileName, IO.FileMode.Open, IO.FileAccess.Read)
         End If
-        NewFormatAB.Load(fs)
-        fs.Close()
+        Try
+            NewFormatAB.Load(fs)
+        Finally
+            fs.Close()
+        End Try
         ' Whatever CompareTo returns is passed straight back. Every caller treats True as "has
         ' unsaved changes".
         Return FormatABG.CompareTo(NewFormatAB)
