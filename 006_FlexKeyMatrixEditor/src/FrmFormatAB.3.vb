@@ -144,8 +144,8 @@ Partial Public Class FrmFormatAB
         FormatABG.SFuncControl.Reserved1(10) = CByte(hexSFuncReserved1_10.Value)
         FormatABG.SFuncControl.Reserved1(11) = CByte(hexSFuncReserved1_11.Value)
         FormatABG.SFuncControl.Reserved1(12) = CByte(hexSFuncReserved1_12.Value)
-        FormatABG.SFuncControl.Reserved1(13) = CByte(hexSFuncReserved1_14.Value)
-        FormatABG.SFuncControl.Reserved1(14) = CByte(hexSFuncReserved1_13.Value)
+        FormatABG.SFuncControl.Reserved1(13) = CByte(hexSFuncReserved1_13.Value)
+        FormatABG.SFuncControl.Reserved1(14) = CByte(hexSFuncReserved1_14.Value)
         FormatABG.SFuncControl.Reserved1(15) = CByte(hexSFuncReserved1_15.Value)
         FormatABG.SFuncControl.Reserved1(16) = CByte(hexSFuncReserved1_16.Value)
         FormatABG.SFuncControl.Reserved1(17) = CByte(hexSFuncReserved1_17.Value)
@@ -355,8 +355,11 @@ Partial Public Class FrmFormatAB
 
         ' The chosen file is opened read-only.
         fs = IO.File.Open(fName, IO.FileMode.Open, IO.FileAccess.Read)
-        fab.Load(fs)
-        fs.Close()
+        Try
+            fab.Load(fs)
+        Finally
+            fs.Close()
+        End Try
 
         ' Only the four key matrices are taken from the imported file. The rest of what fab loaded
         ' is discarded with it. CopyTo at index 0 raises an ArgumentException if a destination
