@@ -198,6 +198,7 @@ Public Class UCFABMacroKey
                 pnlNumlockShift.Visible = True
                 pnlNormal.Visible = False
             Else
+                KeyType = eKeyType.NormalKey
                 lblNormalControl.Text = Hex(ScanCodeEntry.Flag)
                 Select Case ScanCodeEntry.USBCode1 And &HC0S
                     Case &H0S
@@ -206,10 +207,12 @@ Public Class UCFABMacroKey
                         lblUSBCode.Text = "Pg1"
                     Case &H80S
                         lblUSBCode.Text = "PgC"
+                    Case Else
+                        lblUSBCode.Text = "Unknown"
                 End Select
                 ' The page comes from the top two bits of USBCode1, and its low nibble is joined
                 ' to USBCode0. For example, &H47 and &H1A give "Pg1 - 71A".
-                lblUSBCode.Text = lblUSBCode.Text + " - " + Hex(ScanCodeEntry.USBCode1 And &HFS) + Hex(ScanCodeEntry.USBCode0)
+                lblUSBCode.Text = lblUSBCode.Text + " - " + Hex(ScanCodeEntry.USBCode1 And &HFS) + Hex(ScanCodeEntry.USBCode0).PadLeft(2, "0"c)
                 ' Flag bit &H20 adds the E0 prefix to the Set 3 code only. Bit &H08 adds it to
                 ' both Set 1 and Set 2.
                 If (ScanCodeEntry.Flag And &H20S) <> 0 Then
@@ -238,6 +241,7 @@ Public Class UCFABMacroKey
     End Sub
 
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
+        If Common.FormatABG Is Nothing Then Exit Sub
         Dim Dlg As New FrmEditMacroFunc
 
         Dlg.ScanCodeEntry = Common.FormatABG.ScanCodeTable(Me.Tag)
@@ -246,6 +250,7 @@ Public Class UCFABMacroKey
         ' dialog instead. The loaded entry is not used and this dialog is never shown.
         If (Dlg.ScanCodeEntry.Flag And &HC0S) = &H80S Then
             If (Dlg.ScanCodeEntry.Flag And &HFS) > 5 Then
+                Dlg.Dispose()
                 btnExtMacro_Click(Nothing, Nothing)
                 Exit Sub
             End If
@@ -256,6 +261,7 @@ Public Class UCFABMacroKey
             LoadData()
             RaiseEvent DefinitionChanged(Me, EventArgs.Empty)
         End If
+        Dlg.Dispose()
     End Sub
 
     Private Sub btnExtMacro_Click(sender As Object, e As EventArgs) Handles btnExtMacro.Click
@@ -280,5 +286,6 @@ Public Class UCFABMacroKey
             LoadData()
             RaiseEvent DefinitionChanged(Me, EventArgs.Empty)
         End If
+        Dlg.Dispose()
     End Sub
 End Class
