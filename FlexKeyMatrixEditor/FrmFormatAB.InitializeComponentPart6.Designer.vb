@@ -198,7 +198,7 @@ Partial Class FrmFormatAB
         Me.btnCopyMatrix2To3.Text = "Copy to Matrix3"
         Me.btnCopyMatrix2To3.UseVisualStyleBackColor = True
         'btnClearMatrix2
-        Me.btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix2.Location = New System.Drawing.Point(72, 537)
         Me.btnClearMatrix2.Name = "btnClearMatrix2"
         Me.btnClearMatrix2.Size = New System.Drawing.Size(109, 23)

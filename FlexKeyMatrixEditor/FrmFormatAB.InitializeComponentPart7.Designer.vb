@@ -661,7 +661,7 @@ Partial Public Class FrmFormatAB
         '
         'btnClearMatrix3
         '
-        Me.btnClearMatrix3.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix3.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix3.Location = New System.Drawing.Point(72, 537)
         Me.btnClearMatrix3.Name = "btnClearMatrix3"
         Me.btnClearMatrix3.Size = New System.Drawing.Size(109, 23)
