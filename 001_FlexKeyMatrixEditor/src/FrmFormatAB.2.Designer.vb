@@ -1047,7 +1047,7 @@ Partial Class FrmFormatAB
         '
         'btnClearMatrix0
         '
-        Me.btnClearMatrix0.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix0.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix0.Location = New System.Drawing.Point(72, 537)
         Me.btnClearMatrix0.Name = "btnClearMatrix0"
         Me.btnClearMatrix0.Size = New System.Drawing.Size(109, 23)

@@ -337,7 +337,7 @@ Partial Public Class FrmFormatAB
         '
         'btnClearMatrix1
         '
-        btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         btnClearMatrix1.Location = New System.Drawing.Point(72, 537)
         btnClearMatrix1.Name = "btnClearMatrix1"
         btnClearMatrix1.Size = New System.Drawing.Size(109, 23)
@@ -808,7 +808,7 @@ Partial Public Class FrmFormatAB
         '
         'btnClearMatrix2
         '
-        btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         btnClearMatrix2.Location = New System.Drawing.Point(72, 537)
         btnClearMatrix2.Name = "btnClearMatrix2"
         btnClearMatrix2.Size = New System.Drawing.Size(109, 23)

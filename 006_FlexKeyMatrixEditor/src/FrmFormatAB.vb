@@ -95,7 +95,7 @@ Partial Public Class FrmFormatAB
         '
         'btnClearMatrix0
         '
-        Me.btnClearMatrix0.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix0.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix0.Location = New System.Drawing.Point(115, 785)
         Me.btnClearMatrix0.Name = "btnClearMatrix0"
         Me.btnClearMatrix0.Size = New System.Drawing.Size(175, 33)
@@ -555,7 +555,7 @@ Partial Public Class FrmFormatAB
         '
         'btnClearMatrix1
         '
-        Me.btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix1.Location = New System.Drawing.Point(115, 785)
         Me.btnClearMatrix1.Name = "btnClearMatrix1"
         Me.btnClearMatrix1.Size = New System.Drawing.Size(175, 33)
@@ -1025,7 +1025,7 @@ Partial Public Class FrmFormatAB
         '
         'btnClearMatrix2
         '
-        Me.btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix2.Location = New System.Drawing.Point(115, 785)
         Me.btnClearMatrix2.Name = "btnClearMatrix2"
         Me.btnClearMatrix2.Size = New System.Drawing.Size(175, 33)
