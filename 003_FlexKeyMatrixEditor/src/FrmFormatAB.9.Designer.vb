@@ -463,7 +463,7 @@ Partial Class FrmFormatAB
         '
         Me.mnuClose.Index = 6
         Me.mnuClose.MergeOrder = 4
-        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.CtrlC
+        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.None
         Me.mnuClose.Text = "-"
         '
         'mnuExit
