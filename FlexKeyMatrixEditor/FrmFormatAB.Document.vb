@@ -118,8 +118,11 @@ Partial Public Class FrmFormatAB
         ' FileName is set before loading so later saves and CheckModified use the opened file.
         FileName = OpenFileDialog1.FileName
         F = File.Open(FileName, FileMode.Open, FileAccess.Read)
-        FormatABG.Load(F)
-        F.Close()
+        Try
+            FormatABG.Load(F)
+        Finally
+            F.Close()
+        End Try
         SetLoadFlags()
         tabFAB.SelectedIndex = 0
         LoadData("Basic")
@@ -188,8 +191,11 @@ Partial Public Class FrmFormatAB
         Else
             F = File.Open(FileName, FileMode.Open, FileAccess.Read)
         End If
-        FMod.Load(F)
-        F.Close()
+        Try
+            FMod.Load(F)
+        Finally
+            F.Close()
+        End Try
         Return FormatABG.CompareTo(FMod) <> 0
     End Function
 
