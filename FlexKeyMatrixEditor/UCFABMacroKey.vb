@@ -241,7 +241,6 @@ Public Class UCFABMacroKey
     End Sub
 
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
-        If Common.FormatABG Is Nothing Then Exit Sub
         Dim Dlg As New FrmEditMacroFunc
 
         Dlg.ScanCodeEntry = Common.FormatABG.ScanCodeTable(Me.Tag)
